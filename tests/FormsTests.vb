@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Each test drives the forms' default instances, as the program joins them.
 Public Class FormsTests
 
